@@ -8,6 +8,14 @@ namespace MathOperators
 {
     public partial class frmArithmeticOperators : Form
     {
+        private System.ComponentModel.IContainer components;
+        private Label _Label1, _Label3, _Label4, _lblOp2;
+        private TextBox _txtOperand1, _txtOperand2, _txtResult;
+        private GroupBox _GroupBox1;
+        private RadioButton _RadioButton1, _RadioButton2, _RadioButton3, _RadioButton4, _RadioButton5, _RadioButton6, _RadioButton7, _RadioButton8, _RadioButton9;
+        private Button _btnCalc, _btnExit;
+        private int WhichOne;
+
         internal virtual Label Label1 {
             get { return _Label1; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]

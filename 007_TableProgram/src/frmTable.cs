@@ -9,6 +9,11 @@ namespace TableProgram
 {
 	public partial class frmTable : Form
 	{
+		private System.ComponentModel.IContainer components;
+		private Label _Label1, _lblResult;
+		private TextBox _txtNumber, _txtResult;
+		private Button _btnCalc, _btnExit;
+
 		public static void Main()
 		{
 			Application.Run(new frmTable());
