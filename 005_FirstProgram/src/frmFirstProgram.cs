@@ -127,6 +127,7 @@ namespace FirstProgram
 
 		private void btnChange_Click(object sender, System.EventArgs e)
 		{
+			lblName.Width = 200;
 			lblName.Text = "My name is Alex Morgan";
 		}
 

@@ -87,7 +87,9 @@ public class FormTests
     {
         var form = Open<FirstProgram.frmFirstProgram>();
         Click(form, "btnChange");
-        Assert.Equal("My name is Alex Morgan", Find(form, "lblName").Text);
+        var name = (Label)Find(form, "lblName");
+        Assert.Equal("My name is Alex Morgan", name.Text);
+        Assert.True(name.PreferredWidth <= name.Width);
         Click(form, "btnExit");
         Assert.True(form.IsDisposed);
     }
