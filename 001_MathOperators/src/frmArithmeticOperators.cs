@@ -545,6 +545,17 @@ namespace MathOperators
 
         private void btnCalc_Click(object sender, EventArgs e)
         {
+            // The unary operators (8 and 9) read only the first operand.
+            if (!Microsoft.VisualBasic.Information.IsNumeric(txtOperand1.Text) || (WhichOne < 8 && !Microsoft.VisualBasic.Information.IsNumeric(txtOperand2.Text)))
+            {
+                MessageBox.Show("Please enter a number in each operand box.");
+                return;
+            }
+            if ((WhichOne == 5 || WhichOne == 7) && Microsoft.VisualBasic.CompilerServices.IntegerType.FromString(txtOperand2.Text) == 0)
+            {
+                MessageBox.Show("Cannot divide by zero.");
+                return;
+            }
             switch (WhichOne) {
                 case 1:
                     txtResult.Text = Microsoft.VisualBasic.CompilerServices.StringType.FromDouble(Microsoft.VisualBasic.CompilerServices.DoubleType.FromString(txtOperand1.Text) + Microsoft.VisualBasic.CompilerServices.DoubleType.FromString(txtOperand2.Text));

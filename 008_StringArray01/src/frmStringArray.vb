@@ -33,8 +33,13 @@ Partial Public Class frmStringArray
         strDay(6) = "Sunday"
 
 
+        Dim intIndex As Integer
+        If Not Integer.TryParse(txtIndex.Text, intIndex) OrElse intIndex < 1 OrElse intIndex > 7 Then
+            MessageBox.Show("Please enter a number from 1 to 7.")
+            Return
+        End If
         '// display one element in the array when button is clicked
-        txtDay.Text = strDay(CInt(txtIndex.Text) - 1)
+        txtDay.Text = strDay(intIndex - 1)
         ' Both start hidden, so they appear only after a day is shown.
         Label2.Visible = True
         txtDay.Visible = True

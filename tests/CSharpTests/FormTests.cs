@@ -31,6 +31,28 @@ public class FormTests
         else ((Button)control).PerformClick();
     }
 
+    // Clicks the button and closes the modal box it opens; true when one opened.
+    static bool ClickShowsMessage(Form form, string name)
+    {
+        bool opened = false;
+        var timer = new System.Windows.Forms.Timer { Interval = 200 };
+        timer.Tick += delegate
+        {
+            foreach (Form open in Application.OpenForms)
+                if (open != form)
+                {
+                    timer.Stop();
+                    opened = open.Modal;
+                    open.Close();
+                    return;
+                }
+        };
+        timer.Start();
+        Click(form, name);
+        timer.Dispose();
+        return opened;
+    }
+
     static Form Calculate(string op1, string op2, string radio)
     {
         var form = Open<MathOperators.frmArithmeticOperators>();
@@ -65,6 +87,23 @@ public class FormTests
         {
             Assert.Equal(result, Find(form, "txtResult").Text);
             Assert.Equal(op2After, Find(form, "txtOperand2").Text);
+        }
+    }
+
+    [Theory]
+    [InlineData(null, "", "2")]
+    [InlineData(null, "3", "")]
+    [InlineData("RadioButton5", "7", "0")]
+    [InlineData("RadioButton7", "7", "0")]
+    public void MathOperatorsRejectsMissingNumberAndZeroDivisor(string radio, string op1, string op2)
+    {
+        using (var form = Calculate("1", "1", null))
+        {
+            if (radio != null) Click(form, radio);
+            Find(form, "txtOperand1").Text = op1;
+            Find(form, "txtOperand2").Text = op2;
+            Assert.True(ClickShowsMessage(form, "btnCalc"));
+            Assert.Equal("2", Find(form, "txtResult").Text);
         }
     }
 
@@ -116,23 +155,7 @@ public class FormTests
             Find(form, "txtNumber").Text = "5";
             Click(form, "btnCalc");
             Find(form, "txtNumber").Text = input;
-            bool opened = false;
-            var timer = new System.Windows.Forms.Timer { Interval = 200 };
-            timer.Tick += delegate
-            {
-                foreach (Form open in Application.OpenForms)
-                    if (open != form)
-                    {
-                        timer.Stop();
-                        opened = open.Modal;
-                        open.Close();
-                        return;
-                    }
-            };
-            timer.Start();
-            Click(form, "btnCalc");
-            timer.Dispose();
-            Assert.True(opened);
+            Assert.True(ClickShowsMessage(form, "btnCalc"));
             Assert.Equal("25", Find(form, "txtResult").Text);
         }
     }

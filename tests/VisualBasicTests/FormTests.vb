@@ -26,6 +26,27 @@ Public Class FormTests
         End If
     End Sub
 
+    ' Clicks the button and closes the modal box it opens; true when one opened.
+    Private Shared Function ClickShowsMessage(form As Form, name As String) As Boolean
+        Dim opened As Boolean = False
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each open As Form In Application.OpenForms
+                        If open IsNot form Then
+                            timer.Stop()
+                            opened = open.Modal
+                            open.Close()
+                            Return
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            Click(form, name)
+        End Using
+        Return opened
+    End Function
+
     <Fact>
     Public Sub FirstProgram1ChangeShowsNumberAndExitDisposesActiveForm()
         Dim form As Form = Open(New FirstProgram1.frmFirstProgram())
@@ -147,5 +168,19 @@ Public Class FormTests
         Assert.Equal("Sunday", Find(form, "txtDay").Text)
         Click(form, "btnExit")
         Assert.True(form.IsDisposed)
+    End Sub
+
+    <Theory>
+    <InlineData("")>
+    <InlineData("0")>
+    <InlineData("8")>
+    Public Sub StringArray01RejectsInputOutsideOneToSeven(input As String)
+        Using form As Form = Open(New StringArray01.frmStringArray())
+            Find(form, "txtIndex").Text = "1"
+            Click(form, "btnShowDay")
+            Find(form, "txtIndex").Text = input
+            Assert.True(ClickShowsMessage(form, "btnShowDay"))
+            Assert.Equal("Monday", Find(form, "txtDay").Text)
+        End Using
     End Sub
 End Class
