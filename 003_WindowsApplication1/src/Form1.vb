@@ -23,7 +23,6 @@ Public Class Form1
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         Const n As Integer = 10000000
         Dim x As Single
-        Dim start, done As Date
 
         ' TimeString gives whole seconds only, so a run shorter than one second shows identical
         ' start and end times.

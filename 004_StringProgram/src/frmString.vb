@@ -66,7 +66,6 @@ Public Class frmString
 
         Dim Arg1AsInteger As Integer
         Dim Arg2AsInteger As Integer
-        Dim X As Integer
         Dim Str1 As String
         Dim Str2 As String
         ' The String class operations use these copies, while the function operations read the

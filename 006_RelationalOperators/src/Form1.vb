@@ -34,8 +34,6 @@ Public Class Form1
         ckbTrue.Checked = False
         ckbFalse.Checked = False
 
-        Dim test As Integer = 20
-
         Select Case WhichOne
             Case 1 '=
 
