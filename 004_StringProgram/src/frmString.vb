@@ -153,7 +153,7 @@ Public Class frmString
             Case 14                                '  IndexOf()
                 ' The search text is matched as a whole string, from position 0. The result is -1
                 ' when it is not found and 0 when the search text is empty.
-                txtResult.Text = CStr(Str1.IndexOf(CStr(txtArg1.Text)))
+                txtResult.Text = CStr(Str1.IndexOf(txtArg1.Text))
 
 
                 lblArg1.Visible = False
