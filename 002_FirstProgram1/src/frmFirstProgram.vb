@@ -26,10 +26,8 @@ Public Class frmFirstProgram
         lblName.Text = number
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Dim ThisForm As Form
-        ThisForm = ActiveForm
         ' Disposing the form passed to Application.Run ends the program.
-        ThisForm.Dispose()
+        ActiveForm.Dispose()
     End Sub
 
     Private Sub frmFirstProgram_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
