@@ -239,24 +239,24 @@ Public Class frmString
                 ' The array holds a single character taken from the first character of the
                 ' argument. All matching characters at the end are removed, so "xxabcxx" with "x"
                 ' gives "xxabc".
-                Dim Dummy As Char()
-                ReDim Dummy(0)
-                Dummy(0) = CChar(txtArg1.Text)
-                txtResult.Text = Str1.TrimEnd(Dummy)
+                Dim TrimChars As Char()
+                ReDim TrimChars(0)
+                TrimChars(0) = CChar(txtArg1.Text)
+                txtResult.Text = Str1.TrimEnd(TrimChars)
                 lblArg1.Visible = False
                 txtArg1.Visible = False
             Case 24                                ' TrimStart()
-                Dim Dummy As Char()
-                ReDim Dummy(0)
-                Dummy(0) = CChar(txtArg1.Text)
-                txtResult.Text = Str1.TrimStart(Dummy)
+                Dim TrimChars As Char()
+                ReDim TrimChars(0)
+                TrimChars(0) = CChar(txtArg1.Text)
+                txtResult.Text = Str1.TrimStart(TrimChars)
                 lblArg1.Visible = False
                 txtArg1.Visible = False
             Case 25                                ' Trim()
-                Dim Dummy As Char()
-                ReDim Dummy(0)
-                Dummy(0) = CChar(txtArg1.Text)
-                txtResult.Text = Str1.Trim(Dummy)
+                Dim TrimChars As Char()
+                ReDim TrimChars(0)
+                TrimChars(0) = CChar(txtArg1.Text)
+                txtResult.Text = Str1.Trim(TrimChars)
                 lblArg1.Visible = False
                 txtArg1.Visible = False
         End Select
