@@ -20,11 +20,7 @@ namespace MathOperators
             get { return _Label1; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                if (_Label1 != null) {
-                }
                 _Label1 = value;
-                if (_Label1 != null) {
-                }
             }
         }
 
@@ -32,22 +28,14 @@ namespace MathOperators
             get { return _txtOperand2; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                if (_txtOperand2 != null) {
-                }
                 _txtOperand2 = value;
-                if (_txtOperand2 != null) {
-                }
             }
         }
 
         internal virtual Label lblOp2 {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                if (_lblOp2 != null) {
-                }
                 _lblOp2 = value;
-                if (_lblOp2 != null) {
-                }
             }
             get { return _lblOp2; }
         }
@@ -56,11 +44,7 @@ namespace MathOperators
             get { return _GroupBox1; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                if (_GroupBox1 != null) {
-                }
                 _GroupBox1 = value;
-                if (_GroupBox1 != null) {
-                }
             }
         }
 
@@ -128,11 +112,7 @@ namespace MathOperators
             get { return _txtOperand1; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                if (_txtOperand1 != null) {
-                }
                 _txtOperand1 = value;
-                if (_txtOperand1 != null) {
-                }
             }
         }
 
@@ -176,11 +156,7 @@ namespace MathOperators
             get { return _Label4; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                if (_Label4 != null) {
-                }
                 _Label4 = value;
-                if (_Label4 != null) {
-                }
             }
         }
 
@@ -188,11 +164,7 @@ namespace MathOperators
             get { return _Label3; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                if (_Label3 != null) {
-                }
                 _Label3 = value;
-                if (_Label3 != null) {
-                }
             }
         }
 

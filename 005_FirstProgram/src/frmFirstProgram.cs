@@ -24,14 +24,7 @@ namespace FirstProgram
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				if (_lblName != null)
-				{
-				}
-
 				_lblName = value;
-				if (_lblName != null)
-				{
-				}
 			}
 		}
 

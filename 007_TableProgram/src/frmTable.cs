@@ -42,13 +42,7 @@ namespace TableProgram
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._lblResult != null)
-				{
-				}
 				this._lblResult = value;
-				if (this._lblResult != null)
-				{
-				}
 			}
 		}
 
@@ -86,13 +80,7 @@ namespace TableProgram
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._Label1 != null)
-				{
-				}
 				this._Label1 = value;
-				if (this._Label1 != null)
-				{
-				}
 			}
 		}
 
@@ -101,13 +89,7 @@ namespace TableProgram
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._txtResult != null)
-				{
-				}
 				this._txtResult = value;
-				if (this._txtResult != null)
-				{
-				}
 			}
 			get
 			{
@@ -145,13 +127,7 @@ namespace TableProgram
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if (this._txtNumber != null)
-				{
-				}
 				this._txtNumber = value;
-				if (this._txtNumber != null)
-				{
-				}
 			}
 		}
 
