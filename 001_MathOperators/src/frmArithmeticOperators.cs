@@ -223,7 +223,7 @@ namespace MathOperators
 
         public frmArithmeticOperators()
         {
-            Load += Form1_Load;
+            Load += frmArithmeticOperators_Load;
 
             InitializeComponent();
         }
@@ -463,7 +463,7 @@ namespace MathOperators
 
         }
 
-        private void Form1_Load(object sender, EventArgs e)
+        private void frmArithmeticOperators_Load(object sender, EventArgs e)
         {
             RadioButton1.Checked = true;
         }
